@@ -311,7 +311,7 @@ Public Class Form1
         GenerateRandomColour()
     End Sub
     Sub GenerateRandomColour()
-        Dim rand As Random = New Random
+        Dim rand As Random = generator
         ' Next(1, 256) yields 1 to 255, inside the TrackBar range of 0 to 255.
         Dim redd As Integer = rand.Next(1, 256)
         Dim greenn As Integer = rand.Next(1, 256)
@@ -327,9 +327,8 @@ Public Class Form1
             Me.BackColor = Color.Black
         End If
         'Randomly generates up or down
-        Dim generator As New Random()
         Dim Rnumber, gnumber, bnumber As Integer
-        ' The generator here is a local that shadows the form's field. Next(1, 3) gives only 1 or
+        ' The form's generator draws these too, after the colour. Next(1, 3) gives only 1 or
         ' 2, so each direction is an even pick between up and down.
         Rnumber = generator.Next(1, 3)
         gnumber = generator.Next(1, 3)
