@@ -11,9 +11,9 @@ Public Class Form1
     Dim Rdir As String = "up"
     Dim Gdir As String = "up"
     Dim Bdir As String = "up"
-    Dim RedValue As Integer
-    Dim GreenValue As Integer
-    Dim BlueValue As Integer
+    Dim RedSpeed As Integer
+    Dim GreenSpeed As Integer
+    Dim BlueSpeed As Integer
     Dim generator As New Random()
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -59,9 +59,9 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Assigns starting value for random generator
-        BlueValue = generator.Next(1, 6)
-        RedValue = generator.Next(1, 6)
-        GreenValue = generator.Next(1, 6)
+        BlueSpeed = generator.Next(1, 6)
+        RedSpeed = generator.Next(1, 6)
+        GreenSpeed = generator.Next(1, 6)
         'Sets starting position
         x = Location.X
         y = Location.Y
@@ -88,8 +88,8 @@ Public Class Form1
             ' tick 258 fails the test, the direction flips and the value holds for that tick.
             If Rdir = "up" Then
                 'r does direction logic
-                If Red.Value + RedValue < 255 Then
-                    Red.Value = Red.Value + RedValue
+                If Red.Value + RedSpeed < 255 Then
+                    Red.Value = Red.Value + RedSpeed
                 Else
                     Rdir = "down"
                 End If
@@ -97,15 +97,15 @@ Public Class Form1
                 ' value sits at 253 or above. A flip from lower down, such as 251 with a step of
                 ' 4, keeps the old speed.
                 If Red.Value >= 253 Then
-                    RedValue = generator.Next(1, 5)
+                    RedSpeed = generator.Next(1, 5)
                     ' GenerateRandomColour rewrites all three TrackBars and direction strings
                     ' mid-tick. The green and blue blocks below then work on the new values and
                     ' may call it again in the same tick.
                     If ChkRandomColours.Checked Then GenerateRandomColour()
                 End If
             Else
-                If Red.Value - RedValue > 8 Then
-                    Red.Value = Red.Value - RedValue
+                If Red.Value - RedSpeed > 8 Then
+                    Red.Value = Red.Value - RedSpeed
                 Else
                     Rdir = "up"
                 End If
@@ -113,7 +113,7 @@ Public Class Form1
                 ' Decrements stop at 9, so this fires only when the value was already 8 or below
                 ' on entry. Examples are 0 after Stop or a low random or dragged value.
                 If Red.Value <= 8 Then
-                    RedValue = generator.Next(1, 5)
+                    RedSpeed = generator.Next(1, 5)
                     If ChkRandomColours.Checked Then GenerateRandomColour()
                 End If
             End If
@@ -122,47 +122,47 @@ Public Class Form1
         If g.Checked Then
             If Gdir = "up" Then
                 ' Green and blue must stay under 254 rather than 255, so their peak is 253.
-                If Green.Value + GreenValue < 254 Then
-                    Green.Value = Green.Value + GreenValue
+                If Green.Value + GreenSpeed < 254 Then
+                    Green.Value = Green.Value + GreenSpeed
                 Else
                     Gdir = "down"
                 End If
                 If Green.Value >= 253 Then
-                    GreenValue = generator.Next(1, 5)
+                    GreenSpeed = generator.Next(1, 5)
                     If ChkRandomColours.Checked Then GenerateRandomColour()
                 End If
             Else
-                If Green.Value - GreenValue > 8 Then
-                    Green.Value = Green.Value - GreenValue
+                If Green.Value - GreenSpeed > 8 Then
+                    Green.Value = Green.Value - GreenSpeed
                 Else
                     Gdir = "up"
                 End If
 
                 If Green.Value <= 8 Then
-                    GreenValue = generator.Next(1, 5)
+                    GreenSpeed = generator.Next(1, 5)
                     If ChkRandomColours.Checked Then GenerateRandomColour()
                 End If
             End If
         End If
         If chkb.Checked Then
             If Bdir = "up" Then
-                If Blue.Value + BlueValue < 254 Then
-                    Blue.Value = Blue.Value + BlueValue
+                If Blue.Value + BlueSpeed < 254 Then
+                    Blue.Value = Blue.Value + BlueSpeed
                 Else
                     Bdir = "down"
                 End If
                 If Blue.Value >= 253 Then
-                    BlueValue = generator.Next(1, 5)
+                    BlueSpeed = generator.Next(1, 5)
                     If ChkRandomColours.Checked Then GenerateRandomColour()
                 End If
             Else
-                If Blue.Value - BlueValue > 8 Then
-                    Blue.Value = Blue.Value - BlueValue
+                If Blue.Value - BlueSpeed > 8 Then
+                    Blue.Value = Blue.Value - BlueSpeed
                 Else
                     Bdir = "up"
                 End If
                 If Blue.Value <= 8 Then
-                    BlueValue = generator.Next(1, 5)
+                    BlueSpeed = generator.Next(1, 5)
                     If ChkRandomColours.Checked Then GenerateRandomColour()
                 End If
             End If
@@ -259,9 +259,9 @@ Public Class Form1
     'Updates data on main screen
     Sub updatedata()
 
-        Rspeed.Text = RedValue.ToString
-        Gspeed.Text = GreenValue.ToString
-        BSpeed.Text = BlueValue.ToString
+        Rspeed.Text = RedSpeed.ToString
+        Gspeed.Text = GreenSpeed.ToString
+        BSpeed.Text = BlueSpeed.ToString
         RDirection.Text = Rdir
         gDirection.Text = Gdir
         bDirection.Text = Bdir

@@ -35,7 +35,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub LoadDrawsSpeedsAndOffersDualScreenOnlyOnTwoScreens()
         Using f = Shown()
-            For Each speed In New String() {"RedValue", "GreenValue", "BlueValue"}
+            For Each speed In New String() {"RedSpeed", "GreenSpeed", "BlueSpeed"}
                 Assert.InRange(CInt(Field(f, speed)), 1, 5)
             Next
             Assert.True(f.Timer2.Enabled)
@@ -48,7 +48,7 @@ Public Class Form1Tests
     Public Sub TickStepsACheckedChannelAndTheLabelsFollow()
         Using f = Shown()
             f.Red.Value = 100
-            SetField(f, "RedValue", 3)
+            SetField(f, "RedSpeed", 3)
             Raise(f, "Timer2_Tick")
             Assert.Equal(103, f.Red.Value)
             Dim green = f.Green.Value, blue = f.Blue.Value
@@ -64,16 +64,16 @@ Public Class Form1Tests
     Public Sub ChannelsPeakFlipAndHoldAtTheTopAndBottom()
         Using f = Shown()
             f.Red.Value = 250 : f.Green.Value = 250 : f.Blue.Value = 250
-            SetField(f, "RedValue", 4) : SetField(f, "GreenValue", 3) : SetField(f, "BlueValue", 3)
+            SetField(f, "RedSpeed", 4) : SetField(f, "GreenSpeed", 3) : SetField(f, "BlueSpeed", 3)
             Raise(f, "Timer2_Tick")
             Assert.Equal(New Integer() {254, 253, 253}, Rgb(f))
-            SetField(f, "RedValue", 1) : SetField(f, "GreenValue", 1) : SetField(f, "BlueValue", 1)
+            SetField(f, "RedSpeed", 1) : SetField(f, "GreenSpeed", 1) : SetField(f, "BlueSpeed", 1)
             Raise(f, "Timer2_Tick")
             Assert.Equal(New Integer() {254, 253, 253}, Rgb(f))
             Assert.Equal(New Object() {"down", "down", "down"}, {Field(f, "Rdir"), Field(f, "Gdir"), Field(f, "Bdir")})
 
             f.Red.Value = 13
-            SetField(f, "RedValue", 3)
+            SetField(f, "RedSpeed", 3)
             Raise(f, "Timer2_Tick")
             Assert.Equal(10, f.Red.Value)
             Raise(f, "Timer2_Tick")
@@ -173,7 +173,7 @@ Public Class Form1Tests
             f.ChkRandomColours.Checked = True
             f.g.Checked = False : f.chkb.Checked = False
             f.Red.Value = 250
-            SetField(f, "RedValue", 4)
+            SetField(f, "RedSpeed", 4)
             Raise(f, "Timer2_Tick")
             ' Without a new colour the swatch would still show the colour from before the step.
             Assert.Equal(Color.FromArgb(f.Red.Value, f.Green.Value, f.Blue.Value), f.Panel1.BackColor)
