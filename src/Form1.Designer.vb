@@ -46,9 +46,9 @@ Partial Class Form1
         Me.Label1 = New System.Windows.Forms.Label()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.BtnExit = New System.Windows.Forms.Button()
-        Me.chkb = New System.Windows.Forms.CheckBox()
-        Me.g = New System.Windows.Forms.CheckBox()
-        Me.r = New System.Windows.Forms.CheckBox()
+        Me.ChkBlue = New System.Windows.Forms.CheckBox()
+        Me.ChkGreen = New System.Windows.Forms.CheckBox()
+        Me.ChkRed = New System.Windows.Forms.CheckBox()
         Me.Rvalue = New System.Windows.Forms.Label()
         Me.Gvalue = New System.Windows.Forms.Label()
         Me.Bvalue = New System.Windows.Forms.Label()
@@ -207,9 +207,9 @@ Partial Class Form1
         Me.Panel2.Controls.Add(Me.Label1)
         Me.Panel2.Controls.Add(Me.LinkLabel1)
         Me.Panel2.Controls.Add(Me.BtnExit)
-        Me.Panel2.Controls.Add(Me.chkb)
-        Me.Panel2.Controls.Add(Me.g)
-        Me.Panel2.Controls.Add(Me.r)
+        Me.Panel2.Controls.Add(Me.ChkBlue)
+        Me.Panel2.Controls.Add(Me.ChkGreen)
+        Me.Panel2.Controls.Add(Me.ChkRed)
         Me.Panel2.Controls.Add(Me.Rvalue)
         Me.Panel2.Controls.Add(Me.Gvalue)
         Me.Panel2.Controls.Add(Me.Bvalue)
@@ -334,44 +334,44 @@ Partial Class Form1
         Me.BtnExit.Text = "Exit"
         Me.BtnExit.UseVisualStyleBackColor = True
         '
-        'chkb
+        'ChkBlue
         '
-        Me.chkb.AutoSize = True
-        Me.chkb.CheckAlign = System.Drawing.ContentAlignment.BottomLeft
-        Me.chkb.Checked = True
-        Me.chkb.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkb.ForeColor = System.Drawing.Color.White
-        Me.chkb.Location = New System.Drawing.Point(166, 247)
-        Me.chkb.Name = "chkb"
-        Me.chkb.Size = New System.Drawing.Size(15, 14)
-        Me.chkb.TabIndex = 29
-        Me.chkb.UseVisualStyleBackColor = True
+        Me.ChkBlue.AutoSize = True
+        Me.ChkBlue.CheckAlign = System.Drawing.ContentAlignment.BottomLeft
+        Me.ChkBlue.Checked = True
+        Me.ChkBlue.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ChkBlue.ForeColor = System.Drawing.Color.White
+        Me.ChkBlue.Location = New System.Drawing.Point(166, 247)
+        Me.ChkBlue.Name = "ChkBlue"
+        Me.ChkBlue.Size = New System.Drawing.Size(15, 14)
+        Me.ChkBlue.TabIndex = 29
+        Me.ChkBlue.UseVisualStyleBackColor = True
         '
-        'g
+        'ChkGreen
         '
-        Me.g.AutoSize = True
-        Me.g.CheckAlign = System.Drawing.ContentAlignment.BottomLeft
-        Me.g.Checked = True
-        Me.g.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.g.ForeColor = System.Drawing.Color.White
-        Me.g.Location = New System.Drawing.Point(96, 247)
-        Me.g.Name = "g"
-        Me.g.Size = New System.Drawing.Size(15, 14)
-        Me.g.TabIndex = 29
-        Me.g.UseVisualStyleBackColor = True
+        Me.ChkGreen.AutoSize = True
+        Me.ChkGreen.CheckAlign = System.Drawing.ContentAlignment.BottomLeft
+        Me.ChkGreen.Checked = True
+        Me.ChkGreen.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ChkGreen.ForeColor = System.Drawing.Color.White
+        Me.ChkGreen.Location = New System.Drawing.Point(96, 247)
+        Me.ChkGreen.Name = "ChkGreen"
+        Me.ChkGreen.Size = New System.Drawing.Size(15, 14)
+        Me.ChkGreen.TabIndex = 29
+        Me.ChkGreen.UseVisualStyleBackColor = True
         '
-        'r
+        'ChkRed
         '
-        Me.r.AutoSize = True
-        Me.r.CheckAlign = System.Drawing.ContentAlignment.BottomLeft
-        Me.r.Checked = True
-        Me.r.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.r.ForeColor = System.Drawing.Color.White
-        Me.r.Location = New System.Drawing.Point(29, 246)
-        Me.r.Name = "r"
-        Me.r.Size = New System.Drawing.Size(15, 14)
-        Me.r.TabIndex = 29
-        Me.r.UseVisualStyleBackColor = True
+        Me.ChkRed.AutoSize = True
+        Me.ChkRed.CheckAlign = System.Drawing.ContentAlignment.BottomLeft
+        Me.ChkRed.Checked = True
+        Me.ChkRed.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ChkRed.ForeColor = System.Drawing.Color.White
+        Me.ChkRed.Location = New System.Drawing.Point(29, 246)
+        Me.ChkRed.Name = "ChkRed"
+        Me.ChkRed.Size = New System.Drawing.Size(15, 14)
+        Me.ChkRed.TabIndex = 29
+        Me.ChkRed.UseVisualStyleBackColor = True
         '
         'Rvalue
         '
@@ -648,9 +648,9 @@ Partial Class Form1
     Friend WithEvents RDirection As System.Windows.Forms.Label
     Friend WithEvents gDirection As System.Windows.Forms.Label
     Friend WithEvents bDirection As System.Windows.Forms.Label
-    Friend WithEvents chkb As System.Windows.Forms.CheckBox
-    Friend WithEvents g As System.Windows.Forms.CheckBox
-    Friend WithEvents r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBlue As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkGreen As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkRed As System.Windows.Forms.CheckBox
     Friend WithEvents BtnExit As System.Windows.Forms.Button
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -82,12 +82,12 @@ Public Class Form1
         Panel1.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value))
         'Checks if form colour will be changed
         If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value)) Else Me.BackColor = Color.Black
-        If r.Checked Then
+        If ChkRed.Checked Then
             ' Red climbs only while the sum stays under 255, so it peaks at 254, inside the
             ' TrackBar Maximum of 255. With Red at 250 and a step of 4 it goes to 254. On the next
             ' tick 258 fails the test, the direction flips and the value holds for that tick.
             If Rdir = "up" Then
-                'r does direction logic
+                'Red does direction logic
                 If Red.Value + RedSpeed < 255 Then
                     Red.Value = Red.Value + RedSpeed
                 Else
@@ -119,7 +119,7 @@ Public Class Form1
             End If
         End If
 
-        If g.Checked Then
+        If ChkGreen.Checked Then
             If Gdir = "up" Then
                 ' Green and blue must stay under 254 rather than 255, so their peak is 253.
                 If Green.Value + GreenSpeed < 254 Then
@@ -144,7 +144,7 @@ Public Class Form1
                 End If
             End If
         End If
-        If chkb.Checked Then
+        If ChkBlue.Checked Then
             If Bdir = "up" Then
                 If Blue.Value + BlueSpeed < 254 Then
                     Blue.Value = Blue.Value + BlueSpeed

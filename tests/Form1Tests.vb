@@ -86,7 +86,7 @@ Public Class Form1Tests
     Public Sub UncheckedChannelsHoldTheirValues()
         Using f = Shown()
             f.Red.Value = 100 : f.Green.Value = 100 : f.Blue.Value = 100
-            f.r.Checked = False : f.g.Checked = False : f.chkb.Checked = False
+            f.ChkRed.Checked = False : f.ChkGreen.Checked = False : f.ChkBlue.Checked = False
             Raise(f, "Timer2_Tick")
             Assert.Equal(New Integer() {100, 100, 100}, Rgb(f))
         End Using
@@ -171,7 +171,7 @@ Public Class Form1Tests
     Public Sub RandomColoursStartANewColourAtAPeak()
         Using f = Shown()
             f.ChkRandomColours.Checked = True
-            f.g.Checked = False : f.chkb.Checked = False
+            f.ChkGreen.Checked = False : f.ChkBlue.Checked = False
             f.Red.Value = 250
             SetField(f, "RedSpeed", 4)
             Raise(f, "Timer2_Tick")
