@@ -175,11 +175,11 @@ Public Class Form1
         Timer2.Interval = TrackBar1.Value
     End Sub
     'Hides main controls
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHideControls.Click
+    Private Sub BtnHideControls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHideControls.Click
         Panel2.Visible = False
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFullScreen.Click
+    Private Sub BtnFullScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFullScreen.Click
         ' The button text doubles as the mode flag. The MouseMove handlers test it too, so
         ' dragging only works in windowed mode.
         If BtnFullScreen.Text = "Full Screen" Then
@@ -238,14 +238,14 @@ Public Class Form1
         Opacity = TrackBar2.Value / 100
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPlay.Click
+    Private Sub BtnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPlay.Click
         Timer2.Enabled = True
     End Sub
     'This is the pause button
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPause.Click
+    Private Sub BtnPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPause.Click
         Timer2.Enabled = False
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStop.Click
+    Private Sub BtnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStop.Click
         Timer2.Enabled = False
         ' Only the values are reset, so speeds and directions carry over to the next Play.
         ' updatedata refreshes the labels because Timer2 no longer does.
@@ -295,7 +295,7 @@ Public Class Form1
         updatedata()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkApplyToForm.CheckedChanged
+    Private Sub ChkApplyToForm_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkApplyToForm.CheckedChanged
         If ChkApplyToForm.Checked Then
             BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value))
             ' The swatch is hidden while the whole form carries the colour.
@@ -307,7 +307,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGenColour.Click
+    Private Sub BtnGenColour_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGenColour.Click
         GenerateRandomColour()
     End Sub
     Sub GenerateRandomColour()
@@ -349,7 +349,7 @@ Public Class Form1
         MsgBox("RGB Color " + LinkLabel2.Text + " has been copied to the clipboard")
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
         ' End stops the process at once, without raising FormClosing.
         Timer2.Enabled = False
         End
