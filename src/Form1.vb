@@ -48,8 +48,8 @@ Public Class Form1
         ' Clicking the form brings the hidden controls back and also records the drag offset.
         Panel2.Show()
         'Finds mouse location
-        a = MousePosition.X - Location.X
-        b = MousePosition.Y - Location.Y
+        offsetX = MousePosition.X - Location.X
+        offsetY = MousePosition.Y - Location.Y
 
     End Sub
     Dim newPoint As Point = New Point()
@@ -355,22 +355,22 @@ Public Class Form1
         End
     End Sub
     'Code for moving form
-    Dim a As Integer
-    Dim b As Integer
+    Dim offsetX As Integer
+    Dim offsetY As Integer
     Private Sub Label3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseDown
         ' This stores the cursor offset from the form's corner so MouseMove can keep it. A cursor
         ' at (500, 300) over a form at (400, 250) gives 100, 50. Moving the cursor to (600, 320)
         ' then puts the form at (500, 270).
-        a = MousePosition.X - Location.X
-        b = MousePosition.Y - Location.Y
+        offsetX = MousePosition.X - Location.X
+        offsetY = MousePosition.Y - Location.Y
     End Sub
 
     Private Sub Label3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseMove
         If BtnFullScreen.Text = "Full Screen" Then
             If e.Button = System.Windows.Forms.MouseButtons.Left Then
                 newPoint = MousePosition
-                newPoint.X -= a
-                newPoint.Y -= b
+                newPoint.X -= offsetX
+                newPoint.Y -= offsetY
                 Me.Location = newPoint
                 ' The position is kept so that leaving full screen restores where the window was
                 ' dragged.
@@ -381,16 +381,16 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        a = MousePosition.X - Location.X
-        b = MousePosition.Y - Location.Y
+        offsetX = MousePosition.X - Location.X
+        offsetY = MousePosition.Y - Location.Y
     End Sub
 
     Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If BtnFullScreen.Text = "Full Screen" Then
             If e.Button = System.Windows.Forms.MouseButtons.Left Then
                 newPoint = MousePosition
-                newPoint.X -= a
-                newPoint.Y -= b
+                newPoint.X -= offsetX
+                newPoint.Y -= offsetY
                 Me.Location = newPoint
                 x = Location.X
                 y = Location.Y
@@ -399,16 +399,16 @@ Public Class Form1
     End Sub
 
     Private Sub Panel2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseDown
-        a = MousePosition.X - Location.X
-        b = MousePosition.Y - Location.Y
+        offsetX = MousePosition.X - Location.X
+        offsetY = MousePosition.Y - Location.Y
     End Sub
 
     Private Sub Panel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove
         If BtnFullScreen.Text = "Full Screen" Then
             If e.Button = System.Windows.Forms.MouseButtons.Left Then
                 newPoint = MousePosition
-                newPoint.X -= a
-                newPoint.Y -= b
+                newPoint.X -= offsetX
+                newPoint.Y -= offsetY
                 Me.Location = newPoint
                 x = Location.X
                 y = Location.Y
@@ -417,16 +417,16 @@ Public Class Form1
     End Sub
 
     Private Sub Panel1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
-        a = MousePosition.X - Location.X
-        b = MousePosition.Y - Location.Y
+        offsetX = MousePosition.X - Location.X
+        offsetY = MousePosition.Y - Location.Y
     End Sub
 
     Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove
         If BtnFullScreen.Text = "Full Screen" Then
             If e.Button = System.Windows.Forms.MouseButtons.Left Then
                 newPoint = MousePosition
-                newPoint.X -= a
-                newPoint.Y -= b
+                newPoint.X -= offsetX
+                newPoint.Y -= offsetY
                 Me.Location = newPoint
                 x = Location.X
                 y = Location.Y
