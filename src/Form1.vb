@@ -212,11 +212,9 @@ Public Class Form1
             WindowState = FormWindowState.Normal
             ' 809 by 467 matches the designer ClientSize, and with no border Size and ClientSize
             ' agree.
-            Dim Height As Integer = 467
-            Dim Width As Integer = 809
             Dim WindowSize As New Size
-            WindowSize.Height = Height
-            WindowSize.Width = Width
+            WindowSize.Height = 467
+            WindowSize.Width = 809
             Size = WindowSize
             BtnFullScreen.Text = "Full Screen"
             Dim point As New Point
@@ -272,7 +270,7 @@ Public Class Form1
         ' This runs before Timer2_Tick repaints Panel1, so the HTML code shows the colour from the
         ' previous tick. ToHtml gives #RRGGBB for FromArgb colours, but a name such as Black after
         ' Stop sets Color.Black.
-        LinkLabel1.Text = ColorTranslator.ToHtml(Panel1.BackColor).ToString
+        LinkLabel1.Text = ColorTranslator.ToHtml(Panel1.BackColor)
         LinkLabel2.Text = Red.Value.ToString + ", " + Green.Value.ToString + ", " + Blue.Value.ToString
 
     End Sub
@@ -311,14 +309,10 @@ Public Class Form1
         GenerateRandomColour()
     End Sub
     Sub GenerateRandomColour()
-        Dim rand As Random = generator
         ' Next(1, 256) yields 1 to 255, inside the TrackBar range of 0 to 255.
-        Dim redd As Integer = rand.Next(1, 256)
-        Dim greenn As Integer = rand.Next(1, 256)
-        Dim bluee As Integer = rand.Next(1, 256)
-        Red.Value = redd
-        Green.Value = greenn
-        Blue.Value = bluee
+        Red.Value = generator.Next(1, 256)
+        Green.Value = generator.Next(1, 256)
+        Blue.Value = generator.Next(1, 256)
 
         Panel1.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value)
         If ChkApplyToForm.Checked Then
