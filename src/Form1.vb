@@ -79,9 +79,9 @@ Public Class Form1
         'Updates data on main screen
         updatedata()
         'Changes the colour of the panel
-        Panel1.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value))
+        Panel1.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value)
         'Checks if form colour will be changed
-        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value)) Else Me.BackColor = Color.Black
+        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value) Else Me.BackColor = Color.Black
         If ChkRed.Checked Then
             ' Red climbs only while the sum stays under 255, so it peaks at 254, inside the
             ' TrackBar Maximum of 255. With Red at 250 and a step of 4 it goes to 254. On the next
@@ -275,27 +275,27 @@ Public Class Form1
 
     End Sub
     Private Sub Red_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Red.Scroll
-        Panel1.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value))
-        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value)) Else Me.BackColor = Color.Black
+        Panel1.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value)
+        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value) Else Me.BackColor = Color.Black
         updatedata()
     End Sub
 
     Private Sub Green_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Green.Scroll
-        Panel1.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value))
-        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value)) Else Me.BackColor = Color.Black
+        Panel1.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value)
+        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value) Else Me.BackColor = Color.Black
 
         updatedata()
     End Sub
 
     Private Sub Blue_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Blue.Scroll
-        Panel1.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value))
-        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value)) Else Me.BackColor = Color.Black
+        Panel1.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value)
+        If ChkApplyToForm.Checked Then Me.BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value) Else Me.BackColor = Color.Black
         updatedata()
     End Sub
 
     Private Sub ChkApplyToForm_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkApplyToForm.CheckedChanged
         If ChkApplyToForm.Checked Then
-            BackColor = Color.FromArgb((Red.Value), (Green.Value), (Blue.Value))
+            BackColor = Color.FromArgb(Red.Value, Green.Value, Blue.Value)
             ' The swatch is hidden while the whole form carries the colour.
             Panel1.Visible = False
         Else
